@@ -97,9 +97,9 @@ Public Class Form1
             ' parse.
             If comboRandomizationMethod.Text <> "" Then
                 Select Case CType(System.Enum.Parse(GetType(EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods), comboRandomizationMethod.Text, True), EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods)
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegersForEachQuery
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.IdentifierBased
                         txtRandomizationIdentifier.Visible = True
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegerForEachQueryPerDay
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.DateBased
                         txtRandomizationDate.Visible = True
                 End Select
             End If
@@ -202,9 +202,9 @@ Public Class Form1
                 ' Only the field that matches the chosen method is sent. The hidden box's value is
                 ' ignored.
                 Select Case .RandomizationMethod
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegersForEachQuery
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.IdentifierBased
                         .RandomizationIdentifier = txtIntGen_RandomizationIdentifier.Text
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegerForEachQueryPerDay
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.DateBased
                         ' CDate parses with the current culture. The yyyy-MM-dd default set at
                         ' load parses with it.
                         .RandomizationDate = CDate(txtIntGen_RandomizationDate.Text)
@@ -271,9 +271,9 @@ Public Class Form1
                 .RandomizationMethod = System.Enum.Parse(GetType(EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods), comboSeqGen_RandomizationMethod.Text, True)
 
                 Select Case .RandomizationMethod
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegersForEachQuery
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.IdentifierBased
                         .RandomizationIdentifier = txtSeqGen_RandomizationIdentifier.Text
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegerForEachQueryPerDay
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.DateBased
                         .RandomizationDate = CDate(txtSeqGen_RandomizationDate.Text)
                 End Select
             End With
@@ -341,9 +341,9 @@ Public Class Form1
                 .RandomizationMethod = System.Enum.Parse(GetType(EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods), comboStrGen_RandomizationMethod.Text, True)
 
                 Select Case .RandomizationMethod
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegersForEachQuery
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.IdentifierBased
                         .RandomizationIdentifier = txtStrGen_RandomizationIdentifier.Text
-                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.NewIntegerForEachQueryPerDay
+                    Case EJRandomOrgConsumer.StructuresAndEnums.RandomizationMethods.DateBased
                         .RandomizationDate = CDate(txtStrGen_RandomizationDate.Text)
                 End Select
             End With

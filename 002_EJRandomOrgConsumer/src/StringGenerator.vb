@@ -37,7 +37,7 @@ Public Class StringGenerator
             Return _Quantity
         End Get
         Set(ByVal value As Short)
-            If _Quantity < 0 Then
+            If value < 1 Then
                 Throw New Exception("The minimum allowed quantity is 1.")
             ElseIf value > MaxQuantity Then
                 Throw New Exception("The maximum allowed quantity is " & MaxQuantity.ToString("#,###") & ".")
