@@ -74,7 +74,7 @@ Partial Class Form1
         Me.txtStrGen_RandomizationDate = New System.Windows.Forms.TextBox
         Me.txtStrGen_RandomizationIdentifier = New System.Windows.Forms.TextBox
         Me.comboStrGen_RandomizationMethod = New System.Windows.Forms.ComboBox
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.lblStrGen_RandomizationMethod = New System.Windows.Forms.Label
         Me.lblStrGen_AllowNumbers = New System.Windows.Forms.Label
         Me.txtStrGen_StringLength = New System.Windows.Forms.TextBox
         Me.lblStrGen_StringLength = New System.Windows.Forms.Label
@@ -413,7 +413,7 @@ Partial Class Form1
         Me.tpStringGenerator.Controls.Add(Me.txtStrGen_RandomizationDate)
         Me.tpStringGenerator.Controls.Add(Me.txtStrGen_RandomizationIdentifier)
         Me.tpStringGenerator.Controls.Add(Me.comboStrGen_RandomizationMethod)
-        Me.tpStringGenerator.Controls.Add(Me.Label1)
+        Me.tpStringGenerator.Controls.Add(Me.lblStrGen_RandomizationMethod)
         Me.tpStringGenerator.Controls.Add(Me.lblStrGen_AllowNumbers)
         Me.tpStringGenerator.Controls.Add(Me.txtStrGen_StringLength)
         Me.tpStringGenerator.Controls.Add(Me.lblStrGen_StringLength)
@@ -635,14 +635,14 @@ Partial Class Form1
         Me.comboStrGen_RandomizationMethod.Size = New System.Drawing.Size(104, 21)
         Me.comboStrGen_RandomizationMethod.TabIndex = 26
         '
-        'Label1
+        'lblStrGen_RandomizationMethod
         '
-        Me.Label1.Location = New System.Drawing.Point(8, 160)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(144, 21)
-        Me.Label1.TabIndex = 19
-        Me.Label1.Text = "Randomization Method:"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblStrGen_RandomizationMethod.Location = New System.Drawing.Point(8, 160)
+        Me.lblStrGen_RandomizationMethod.Name = "lblStrGen_RandomizationMethod"
+        Me.lblStrGen_RandomizationMethod.Size = New System.Drawing.Size(144, 21)
+        Me.lblStrGen_RandomizationMethod.TabIndex = 19
+        Me.lblStrGen_RandomizationMethod.Text = "Randomization Method:"
+        Me.lblStrGen_RandomizationMethod.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblStrGen_AllowNumbers
         '
@@ -830,7 +830,7 @@ Partial Class Form1
     Friend WithEvents txtStrGen_RandomizationDate As System.Windows.Forms.TextBox
     Friend WithEvents txtStrGen_RandomizationIdentifier As System.Windows.Forms.TextBox
     Friend WithEvents comboStrGen_RandomizationMethod As System.Windows.Forms.ComboBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblStrGen_RandomizationMethod As System.Windows.Forms.Label
     Friend WithEvents lblStrGen_AllowNumbers As System.Windows.Forms.Label
     Friend WithEvents txtStrGen_StringLength As System.Windows.Forms.TextBox
     Friend WithEvents lblStrGen_StringLength As System.Windows.Forms.Label

@@ -356,7 +356,7 @@ Public Class Form1
 
                 lvStrGen_Results.Items.Clear()
                 For Each element As String In strResults
-                    lvStrGen_Results.Items.Add(element.ToString)
+                    lvStrGen_Results.Items.Add(element)
                 Next
 
                 lblStrGen_LastUpdated.Text = "Last Updated: " & Now().ToString("yyyy-MM-dd h:mm:ss.f tt")
